@@ -85,4 +85,27 @@ NonGoodResultHnd:
         tbCert.Enabled = rbUseCertFile.Checked
         tbCertPassword.Enabled = rbUseCertFile.Checked
     End Sub
+
+    ''' <summary>
+    ''' The chosen certificate, loaded when read: the .pfx file with its password (key exportable, for
+    ''' signing) or the selected row of the store list. Throws where neither can be had.
+    ''' </summary>
+    Public ReadOnly Property Cert As X509Certificate2
+        Get
+            If rbUseCertFile.Checked Then
+                Return New X509Certificate2(tbCert.Text, tbCertPassword.Text, X509KeyStorageFlags.Exportable)
+            End If
+            Return DirectCast(DGCertList.SelectedRows(0).Tag, X509Certificate2)
+        End Get
+    End Property
+
+    Private Sub RefreshSystemCertificateList()
+        Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
+        store.Open(OpenFlags.ReadOnly)
+        DGCertList.Rows.Clear()
+        For Each c As X509Certificate2 In store.Certificates
+            DGCertList.Rows(DGCertList.Rows.Add(c.SubjectName.CommonName, c.IssuerName.CommonName, c.NotAfter)).Tag = c
+        Next
+        store.Close()
+    End Sub
 End Class
