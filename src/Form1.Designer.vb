@@ -22,6 +22,11 @@ Partial Class Form1
         Me.TextBoxSelSignature = New System.Windows.Forms.TextBox()
         Me.ButtonSelSignature = New System.Windows.Forms.Button()
         Me.ButtonRegister = New System.Windows.Forms.Button()
+        Me.TextBoxDocument = New System.Windows.Forms.TextBox()
+        Me.ButtonBrowse = New System.Windows.Forms.Button()
+        Me.ButtonSign = New System.Windows.Forms.Button()
+        Me.ButtonSignatures = New System.Windows.Forms.Button()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.SuspendLayout()
         '
         'TextBoxSelSignature
@@ -47,8 +52,44 @@ Partial Class Form1
         Me.ButtonRegister.Location = New System.Drawing.Point(317, 70)
         Me.ButtonRegister.Name = "ButtonRegister"
         Me.ButtonRegister.Size = New System.Drawing.Size(113, 23)
-        Me.ButtonRegister.TabIndex = 2
+        Me.ButtonRegister.TabIndex = 6
         Me.ButtonRegister.Text = "Register..."
+        '
+        'TextBoxDocument
+        '
+        Me.TextBoxDocument.Location = New System.Drawing.Point(12, 43)
+        Me.TextBoxDocument.Name = "TextBoxDocument"
+        Me.TextBoxDocument.Size = New System.Drawing.Size(299, 20)
+        Me.TextBoxDocument.TabIndex = 2
+        '
+        'ButtonBrowse
+        '
+        Me.ButtonBrowse.Location = New System.Drawing.Point(317, 41)
+        Me.ButtonBrowse.Name = "ButtonBrowse"
+        Me.ButtonBrowse.Size = New System.Drawing.Size(113, 23)
+        Me.ButtonBrowse.TabIndex = 3
+        Me.ButtonBrowse.Text = "Browse..."
+        '
+        'ButtonSign
+        '
+        Me.ButtonSign.Location = New System.Drawing.Point(12, 70)
+        Me.ButtonSign.Name = "ButtonSign"
+        Me.ButtonSign.Size = New System.Drawing.Size(113, 23)
+        Me.ButtonSign.TabIndex = 4
+        Me.ButtonSign.Text = "Sign"
+        '
+        'ButtonSignatures
+        '
+        Me.ButtonSignatures.Location = New System.Drawing.Point(131, 70)
+        Me.ButtonSignatures.Name = "ButtonSignatures"
+        Me.ButtonSignatures.Size = New System.Drawing.Size(113, 23)
+        Me.ButtonSignatures.TabIndex = 5
+        Me.ButtonSignatures.Text = "Signatures..."
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.Filter = "PDF Document (*.pdf) | *.pdf"
+        Me.OpenFileDialog1.RestoreDirectory = True
         '
         'Form1
         '
@@ -57,6 +98,10 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(442, 105)
         Me.Controls.Add(Me.TextBoxSelSignature)
         Me.Controls.Add(Me.ButtonSelSignature)
+        Me.Controls.Add(Me.TextBoxDocument)
+        Me.Controls.Add(Me.ButtonBrowse)
+        Me.Controls.Add(Me.ButtonSign)
+        Me.Controls.Add(Me.ButtonSignatures)
         Me.Controls.Add(Me.ButtonRegister)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -69,5 +114,10 @@ Partial Class Form1
     Friend WithEvents TextBoxSelSignature As System.Windows.Forms.TextBox
     Friend WithEvents ButtonSelSignature As System.Windows.Forms.Button
     Friend WithEvents ButtonRegister As System.Windows.Forms.Button
+    Friend WithEvents TextBoxDocument As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonBrowse As System.Windows.Forms.Button
+    Friend WithEvents ButtonSign As System.Windows.Forms.Button
+    Friend WithEvents ButtonSignatures As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
 End Class
