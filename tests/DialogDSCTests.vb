@@ -1,17 +1,4 @@
-Imports System.Security.Cryptography.X509Certificates
-
 Public Class DialogDSCTests
-
-    Private Sub ChooseFile(ByVal password As String, Optional ByVal failing As Boolean = False)
-        Later(Sub()
-                  Forms.DialogDSC.rbUseCertFile.Checked = True
-                  Forms.DialogDSC.tbCert.Text = Pfx
-                  Forms.DialogDSC.tbCertPassword.Text = password
-                  If failing Then Later(AddressOf CloseMessageBox)
-                  Forms.DialogDSC.OK_Button.PerformClick()
-              End Sub)
-        Forms.Form1.ButtonSelSignature.PerformClick()
-    End Sub
 
     <Fact>
     Public Sub PfxAndPasswordNameTheSignerOnForm1()

@@ -42,6 +42,18 @@ Module UI
         timer.Start()
     End Sub
 
+    ''' <summary>Picks the test .pfx in DialogDSC, opened from Form1, and presses OK.</summary>
+    Public Sub ChooseFile(ByVal password As String, Optional ByVal failing As Boolean = False)
+        Later(Sub()
+                  Forms.DialogDSC.rbUseCertFile.Checked = True
+                  Forms.DialogDSC.tbCert.Text = Pfx
+                  Forms.DialogDSC.tbCertPassword.Text = password
+                  If failing Then Later(AddressOf CloseMessageBox)
+                  Forms.DialogDSC.OK_Button.PerformClick()
+              End Sub)
+        Forms.Form1.ButtonSelSignature.PerformClick()
+    End Sub
+
     ''' <summary>Closes the message box in front.</summary>
     Public Sub CloseMessageBox()
         Application.OpenForms(Application.OpenForms.Count - 1).Close()
