@@ -22,12 +22,12 @@ Partial Class DialogSignature
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.OK_Button = New System.Windows.Forms.Button()
         Me.Cancel_Button = New System.Windows.Forms.Button()
-        Me.DGCertList = New System.Windows.Forms.DataGridView()
-        Me.IssuedBy = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.IssuedTo = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Expiration = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DGSignatureList = New System.Windows.Forms.DataGridView()
+        Me.SignedBy = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SignDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Reason = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TableLayoutPanel1.SuspendLayout()
-        CType(Me.DGCertList, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DGSignatureList, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'TableLayoutPanel1
@@ -64,41 +64,41 @@ Partial Class DialogSignature
         Me.Cancel_Button.TabIndex = 1
         Me.Cancel_Button.Text = "Cancel"
         '
-        'DGCertList
+        'DGSignatureList
         '
-        Me.DGCertList.AllowUserToAddRows = False
-        Me.DGCertList.AllowUserToDeleteRows = False
-        Me.DGCertList.AllowUserToResizeRows = False
-        Me.DGCertList.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DGCertList.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IssuedBy, Me.IssuedTo, Me.Expiration})
-        Me.DGCertList.Location = New System.Drawing.Point(5, 21)
-        Me.DGCertList.MultiSelect = False
-        Me.DGCertList.Name = "DGCertList"
-        Me.DGCertList.ReadOnly = True
-        Me.DGCertList.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DGCertList.ShowEditingIcon = False
-        Me.DGCertList.Size = New System.Drawing.Size(418, 118)
-        Me.DGCertList.TabIndex = 7
+        Me.DGSignatureList.AllowUserToAddRows = False
+        Me.DGSignatureList.AllowUserToDeleteRows = False
+        Me.DGSignatureList.AllowUserToResizeRows = False
+        Me.DGSignatureList.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DGSignatureList.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SignedBy, Me.SignDate, Me.Reason})
+        Me.DGSignatureList.Location = New System.Drawing.Point(5, 21)
+        Me.DGSignatureList.MultiSelect = False
+        Me.DGSignatureList.Name = "DGSignatureList"
+        Me.DGSignatureList.ReadOnly = True
+        Me.DGSignatureList.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DGSignatureList.ShowEditingIcon = False
+        Me.DGSignatureList.Size = New System.Drawing.Size(418, 118)
+        Me.DGSignatureList.TabIndex = 7
         '
-        'IssuedBy
+        'SignedBy
         '
-        Me.IssuedBy.HeaderText = "Signed By"
-        Me.IssuedBy.Name = "IssuedBy"
-        Me.IssuedBy.ReadOnly = True
-        Me.IssuedBy.Width = 125
+        Me.SignedBy.HeaderText = "Signed By"
+        Me.SignedBy.Name = "SignedBy"
+        Me.SignedBy.ReadOnly = True
+        Me.SignedBy.Width = 125
         '
-        'IssuedTo
+        'SignDate
         '
-        Me.IssuedTo.HeaderText = "Date / Time"
-        Me.IssuedTo.Name = "IssuedTo"
-        Me.IssuedTo.ReadOnly = True
-        Me.IssuedTo.Width = 150
+        Me.SignDate.HeaderText = "Date / Time"
+        Me.SignDate.Name = "SignDate"
+        Me.SignDate.ReadOnly = True
+        Me.SignDate.Width = 150
         '
-        'Expiration
+        'Reason
         '
-        Me.Expiration.HeaderText = "Reason"
-        Me.Expiration.Name = "Expiration"
-        Me.Expiration.ReadOnly = True
+        Me.Reason.HeaderText = "Reason"
+        Me.Reason.Name = "Reason"
+        Me.Reason.ReadOnly = True
         '
         'DialogSignature
         '
@@ -107,7 +107,7 @@ Partial Class DialogSignature
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel_Button
         Me.ClientSize = New System.Drawing.Size(438, 202)
-        Me.Controls.Add(Me.DGCertList)
+        Me.Controls.Add(Me.DGSignatureList)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
@@ -117,16 +117,16 @@ Partial Class DialogSignature
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "List of Signatures in the Document"
         Me.TableLayoutPanel1.ResumeLayout(False)
-        CType(Me.DGCertList, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DGSignatureList, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Cancel_Button As System.Windows.Forms.Button
-    Friend WithEvents DGCertList As System.Windows.Forms.DataGridView
-    Friend WithEvents IssuedBy As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents IssuedTo As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Expiration As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DGSignatureList As System.Windows.Forms.DataGridView
+    Friend WithEvents SignedBy As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SignDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Reason As System.Windows.Forms.DataGridViewTextBoxColumn
 
 End Class

@@ -1,7 +1,3 @@
-''' <summary>
-''' Columns IssuedBy, IssuedTo and Expiration hold signer, date/time and reason, as their header
-''' texts show.
-''' </summary>
 Public Class DialogSignature
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click

@@ -53,10 +53,10 @@ Public Class Form1
             Dim reader As New PdfReader(TextBoxDocument.Text)
             Dim fields As AcroFields = reader.AcroFields
 
-            DialogSignature.DGCertList.Rows.Clear()
+            DialogSignature.DGSignatureList.Rows.Clear()
             For Each name As String In fields.GetSignatureNames()
                 Dim signature As PdfPkcs7 = fields.VerifySignature(name)
-                DialogSignature.DGCertList.Rows.Add(signature.SignName, signature.SignDate, signature.Reason)
+                DialogSignature.DGSignatureList.Rows.Add(signature.SignName, signature.SignDate, signature.Reason)
             Next
             reader.Close()
 

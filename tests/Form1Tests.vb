@@ -17,8 +17,8 @@ Public Class Form1Tests
     Private Function ListedSigners() As List(Of String)
         Dim signers As New List(Of String)
         Later(Sub()
-                  For Each row As DataGridViewRow In Forms.DialogSignature.DGCertList.Rows
-                      signers.Add(CStr(row.Cells("IssuedBy").Value))
+                  For Each row As DataGridViewRow In Forms.DialogSignature.DGSignatureList.Rows
+                      signers.Add(CStr(row.Cells("SignedBy").Value))
                   Next
                   Forms.DialogSignature.OK_Button.PerformClick()
               End Sub)
