@@ -22,7 +22,7 @@ Public Class DialogRegister
 
     End Sub
 
-    Private Sub frmRegister_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub DialogRegister_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         TxtComputerID.Text = ThisComputerID
     End Sub
