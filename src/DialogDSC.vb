@@ -24,7 +24,7 @@ Public Class DialogDSC
         Dim issuedTo As String
 
         Try
-            issuedTo = Cert.SubjectName.CommonName.ToString
+            issuedTo = Cert.SubjectName.CommonName
             ' An empty common name still closes with OK, but it clears the signer shown on the
             ' main window and subjectName.
             If issuedTo <> "" Then
